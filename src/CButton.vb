@@ -37,10 +37,25 @@ Public Class CButton
     Private Sub CButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
         RaiseEvent CButtonClick(Me, New System.EventArgs)
     End Sub
-    Public ReadOnly Property Caption() As String
+    Private Sub CButton_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Rect = Me.ClientRectangle
+    End Sub
+    Private Sub CButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+        MouseP = MousePos.Hover
+        Me.Invalidate()
+    End Sub
+    Private Sub CButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        MouseP = MousePos.Leave
+        Me.Invalidate()
+    End Sub
+    Public Property Caption() As String
         Get
             Return strCap
         End Get
+        Set(ByVal value As String)
+            strCap = value
+            Me.Invalidate()
+        End Set
     End Property
     Public Shadows Property ForeColor() As System.Drawing.Color
         Get
