@@ -27,6 +27,7 @@ Partial Class Form1
         '
         'ShMonthCalendar1
         '
+        Me.ShMonthCalendar1.AutoSize = True
         Me.ShMonthCalendar1.Location = New System.Drawing.Point(0, 0)
         Me.ShMonthCalendar1.Name = "ShMonthCalendar1"
         Me.ShMonthCalendar1.Size = New System.Drawing.Size(214, 166)
@@ -34,6 +35,8 @@ Partial Class Form1
         '
         'Form1
         '
+        Me.AutoSize = True
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(214, 166)
         Me.Controls.Add(Me.ShMonthCalendar1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None

@@ -18,6 +18,10 @@ Public Class DateTimePickerTests
             Dim popup As Form1 = picker.frmDateValu
             Assert.True(popup.Visible)
             Assert.Equal(picker.PointToScreen(New Point(0, picker.Height)), popup.Location)
+            Dim calendar As ShMonthCalendar = popup.ShMonthCalendar1
+            For Each part As Control In New Control() {calendar.PanDays, calendar.pbxL, calendar.pbxR, calendar.lblToday}
+                Assert.True(popup.ClientRectangle.Contains(popup.RectangleToClient(part.RectangleToScreen(part.ClientRectangle))), part.Name)
+            Next
 
             ' The click on the day activates the popup; a click elsewhere deactivates it.
             popup.Activate()
