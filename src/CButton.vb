@@ -76,7 +76,9 @@ Public Class CButton
         Set(ByVal value As IsSHToDay)
             IsToDate = value
 
-            CButton_Paint(Me, New PaintEventArgs(Me.CreateGraphics, Rect))
+            Using G As Graphics = Me.CreateGraphics
+                CButton_Paint(Me, New PaintEventArgs(G, Rect))
+            End Using
 
         End Set
     End Property
@@ -94,12 +96,12 @@ Public Class CButton
             Dim btext As New SolidBrush(Me.penColor)
             Dim hyte As Integer
             Dim rr As New Rectangle
-            rr = e.ClipRectangle
+            rr = Me.ClientRectangle
 
-            ' Vertical offset that centres the text, e.g. clip height 51 and text height 21 give
+            ' Vertical offset that centres the text, e.g. button height 51 and text height 21 give
             ' (51 - 21) / 2 = 15. An odd difference such as 31 gives 15.5, which rounds to even,
             ' so 16.
-            hyte = CInt(e.ClipRectangle.Height - e.Graphics.MeasureString(strCap, TextFont).Height) / 2
+            hyte = CInt(rr.Height - e.Graphics.MeasureString(strCap, TextFont).Height) / 2
 
             rr.Offset(0, hyte)
 
@@ -138,7 +140,9 @@ Public Class CButton
 
                 End If
             End If
-
+            TextF.Dispose()
+            TextFont.Dispose()
+            btext.Dispose()
 
         End If
     End Sub

@@ -10,6 +10,7 @@ Partial Class DateTimePicker
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then frmDateValu.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -14,7 +14,7 @@ Public Class DateTimePicker
     Public Event DateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
     ''' <summary>
-    ''' One popup per control, reused: it is hidden on deactivate, never closed here.
+    ''' One popup per control, reused: it is hidden on deactivate and disposed with the control.
     ''' </summary>
     Friend WithEvents frmDateValu As New Form1
     ''' <summary>

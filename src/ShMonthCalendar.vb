@@ -120,6 +120,8 @@ Partial Public Class ShMonthCalendar
                 e.Graphics.DrawLine(Pens.Gray, 20, 24, 192, 24)
             End If
             e.Graphics.DrawString(Days, Fn, B, 17, 3)
+            Fn.Dispose()
+            B.Dispose()
         End If
     End Sub
     ''' <summary>
@@ -321,9 +323,11 @@ Partial Public Class ShMonthCalendar
             Dim PanX, PanY As Integer
             PanX = Me.PointToScreen(Me.PanDays.Location).X
             PanY = Me.PointToScreen(Me.PanDays.Location).Y
+            If HBitmap IsNot Nothing Then HBitmap.Dispose()
             HBitmap = New Bitmap(PanDays.Size.Width, PanDays.Size.Height, G)
-            Dim G2 As Graphics = Graphics.FromImage(HBitmap)
-            G2.CopyFromScreen(PanX, PanY, 0, 0, PanDays.Size)
+            Using G2 As Graphics = Graphics.FromImage(HBitmap)
+                G2.CopyFromScreen(PanX, PanY, 0, 0, PanDays.Size)
+            End Using
             Return HBitmap
         Catch
             If Not G Is Nothing Then
@@ -342,12 +346,14 @@ Partial Public Class ShMonthCalendar
     ''' any slide still running.
     ''' </summary>
     Private Sub Movee(ByVal Pan As Panel, ByVal MoveStat As MoveState, ByVal RirhtTimer As Timer, ByVal LeftTimer As Timer)
+        If Gr IsNot Nothing Then Gr.Dispose()
         Gr = Me.CreateGraphics
         Dim Rec As New Rectangle(Me.PanDays.Left, Me.PanDays.Top, Pan.Width, Pan.Height)
         Dim Reg As New Region(Rec)
         ' The clip limits drawing to the area of the day panel, where the month and year panels
         ' are also placed in Load.
         Gr.Clip = Reg
+        Reg.Dispose()
         Y = Me.PanDays.Top
         Pan.Visible = False
         ' Both draws move 10 px per 10 ms tick. For a 206 px panel that is about 21 steps before
