@@ -86,16 +86,16 @@ Module Module1
         End Function
 
         Public Function ShToDay(ByVal MiDate As Date, ByVal DateFormat As DateFormat) As String
-            Dim mytime As New System.Globalization.PersianCalendar()
+            Dim objCalendar As New System.Globalization.PersianCalendar()
             If DateFormat = DateFormat.LongDate Then
-                Dim strDayName As String, strDay As Integer, MonthName As String
-                Dim Integer_MonthName As Integer
+                Dim strDayName As String, DayOfWeekNumber As Integer, MonthName As String
+                Dim MonthNumber As Integer
                 strDayName = Nothing
                 MonthName = Nothing
                 ' DayOfWeek counts from Sunday as 0, so Saturday is 6.
-                strDay = mytime.GetDayOfWeek(MiDate)
-                Integer_MonthName = mytime.GetMonth(MiDate)
-                Select Case strDay
+                DayOfWeekNumber = objCalendar.GetDayOfWeek(MiDate)
+                MonthNumber = objCalendar.GetMonth(MiDate)
+                Select Case DayOfWeekNumber
                     Case 6
                         strDayName = "شنبه"
                     Case 0
@@ -111,7 +111,7 @@ Module Module1
                     Case 5
                         strDayName = "جمعه"
                 End Select
-                Select Case Integer_MonthName
+                Select Case MonthNumber
                     Case 1
                         MonthName = "فروردین"
                     Case 2
@@ -137,10 +137,10 @@ Module Module1
                     Case 12
                         MonthName = "اسفند"
                 End Select
-                Return strDayName & " ," & mytime.GetDayOfMonth(MiDate) & "  " & MonthName & "  ," & mytime.GetYear(MiDate)
+                Return strDayName & " ," & objCalendar.GetDayOfMonth(MiDate) & "  " & MonthName & "  ," & objCalendar.GetYear(MiDate)
             Else
                 ' Parts are not zero-padded, so the fifth of month 1 of 1402 gives "1402/1/5".
-                Return mytime.GetYear(MiDate) & "/" & mytime.GetMonth(MiDate) & "/" & mytime.GetDayOfMonth(MiDate)
+                Return objCalendar.GetYear(MiDate) & "/" & objCalendar.GetMonth(MiDate) & "/" & objCalendar.GetDayOfMonth(MiDate)
             End If
 
         End Function
