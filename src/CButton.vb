@@ -94,33 +94,32 @@ Public Class CButton
             ' If this font family is not installed, GDI+ substitutes a default family.
             Dim TextFont As New Font("B Koodak", 9, FontStyle.Bold, GraphicsUnit.Point)
             Dim btext As New SolidBrush(Me.penColor)
-            Dim hyte As Integer
-            Dim rr As New Rectangle
-            rr = Me.ClientRectangle
+            Dim TextTop As Integer
+            Dim TextRect As Rectangle = Me.ClientRectangle
 
             ' Vertical offset that centres the text, e.g. button height 51 and text height 21 give
             ' (51 - 21) / 2 = 15. An odd difference such as 31 gives 15.5, which rounds to even,
             ' so 16.
-            hyte = CInt(rr.Height - e.Graphics.MeasureString(strCap, TextFont).Height) / 2
+            TextTop = CInt(TextRect.Height - e.Graphics.MeasureString(strCap, TextFont).Height) / 2
 
-            rr.Offset(0, hyte)
+            TextRect.Offset(0, TextTop)
 
 
             ' A today day always shows its image, whether or not the mouse is over it.
             If IsToDay = IsSHToDay.Yes Then
                 If Width <= 40 Then
                     e.Graphics.DrawImage(Me.ImageTodaySmall, 0, 0, Width, Height)
-                    e.Graphics.DrawString(strCap, TextFont, btext, rr, TextF)
+                    e.Graphics.DrawString(strCap, TextFont, btext, TextRect, TextF)
                 Else
                     e.Graphics.DrawImage(Me.ImageTodayBig, 0, 0, Width, Height)
-                    e.Graphics.DrawString(strCap, TextFont, btext, rr, TextF)
+                    e.Graphics.DrawString(strCap, TextFont, btext, TextRect, TextF)
                 End If
 
             Else
                 ' A selected day always uses the small image, whatever the width.
                 If IsToDay = IsSHToDay.SelectedDay Then
                     e.Graphics.DrawImage(Me.ImageSmall, 0, 0, Width, Height)
-                    e.Graphics.DrawString(strCap, TextFont, btext, rr, TextF)
+                    e.Graphics.DrawString(strCap, TextFont, btext, TextRect, TextF)
                 Else
 
                     ' Ordinary days show an image only while hovered; otherwise only the text over
@@ -128,14 +127,14 @@ Public Class CButton
                     If MouseP = MousePos.Hover Then
                         If Width <= 40 Then
                             e.Graphics.DrawImage(Me.ImageSmall, 0, 0, Width, Height)
-                            e.Graphics.DrawString(strCap, TextFont, btext, rr, TextF)
+                            e.Graphics.DrawString(strCap, TextFont, btext, TextRect, TextF)
                         Else
                             e.Graphics.DrawImage(Me.ImageBig, 0, 0, Width, Height)
-                            e.Graphics.DrawString(strCap, TextFont, btext, rr, TextF)
+                            e.Graphics.DrawString(strCap, TextFont, btext, TextRect, TextF)
                         End If
 
                     Else
-                        e.Graphics.DrawString(strCap, TextFont, btext, rr, TextF)
+                        e.Graphics.DrawString(strCap, TextFont, btext, TextRect, TextF)
                     End If
 
                 End If
