@@ -176,9 +176,9 @@ Partial Public Class ShMonthCalendar
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If Me.Stat = State.Days Then
                 ' The screenshot has to be taken before the page is redrawn, so that the old page
-                ' slides out. Movee must also run before DrawDate.
+                ' slides out. StartSlide must also run before DrawDate.
                 CreateScreenShotFromForm()
-                Movee(Me.PanDays, MoveState.LD, tmrRD, tmrLD)
+                StartSlide(Me.PanDays, MoveState.LD, tmrRD, tmrLD)
                 Dim Parts() As String = Split(lblHeader.Text, "  ")
                 Dim MonthNumber As Integer = ShamsiDate.GetShMonthNumber(Parts(0)) - 1
                 Dim YearNumber As Integer = Parts(1)
@@ -190,12 +190,12 @@ Partial Public Class ShMonthCalendar
 
             ElseIf Me.Stat = State.Months Then
                 CreateScreenShotFromForm()
-                Movee(Me.PanMonths, MoveState.LD, tmrRM, tmrLM)
+                StartSlide(Me.PanMonths, MoveState.LD, tmrRM, tmrLM)
                 ' In month view the header holds only the year.
                 Me.lblHeader.Text = CInt(Me.lblHeader.Text) - 1
             ElseIf Me.Stat = State.Years Then
                 CreateScreenShotFromForm()
-                Movee(Me.PanYears, MoveState.LD, tmrRY, tmrLY)
+                StartSlide(Me.PanYears, MoveState.LD, tmrRY, tmrLY)
                 ' YearBtns(1) holds the year just before the shown decade, so passing it to
                 ' DrawYears draws the previous decade.
                 DrawYears(YearBtns(1).Caption)
@@ -206,7 +206,7 @@ Partial Public Class ShMonthCalendar
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If Me.Stat = State.Days Then
                 CreateScreenShotFromForm()
-                Movee(Me.PanDays, MoveState.RD, tmrRD, tmrLD)
+                StartSlide(Me.PanDays, MoveState.RD, tmrRD, tmrLD)
                 Dim Parts() As String = Split(lblHeader.Text, "  ")
                 Dim MonthNumber As Integer = 1 + ShamsiDate.GetShMonthNumber(Parts(0))
                 Dim YearNumber As Integer = Parts(1)
@@ -217,11 +217,11 @@ Partial Public Class ShMonthCalendar
                 DrawDate(YearNumber, MonthNumber)
             ElseIf Me.Stat = State.Months Then
                 CreateScreenShotFromForm()
-                Movee(Me.PanMonths, MoveState.RD, tmrRM, tmrLM)
+                StartSlide(Me.PanMonths, MoveState.RD, tmrRM, tmrLM)
                 Me.lblHeader.Text = CInt(Me.lblHeader.Text) + 1
             ElseIf Me.Stat = State.Years Then
                 CreateScreenShotFromForm()
-                Movee(Me.PanYears, MoveState.RD, tmrRY, tmrLY)
+                StartSlide(Me.PanYears, MoveState.RD, tmrRY, tmrLY)
                 ' YearBtns(2) is the first year of the shown decade, and adding 10 moves to the
                 ' next decade.
                 DrawYears(CInt(YearBtns(2).Caption) + 10)
@@ -345,7 +345,7 @@ Partial Public Class ShMonthCalendar
     ''' X1, X2, Y, Gr and HBitmap are shared by all six timers, so a new call replaces the state of
     ''' any slide still running.
     ''' </summary>
-    Private Sub Movee(ByVal Pan As Panel, ByVal MoveStat As MoveState, ByVal RirhtTimer As Timer, ByVal LeftTimer As Timer)
+    Private Sub StartSlide(ByVal Pan As Panel, ByVal MoveStat As MoveState, ByVal RightTimer As Timer, ByVal LeftTimer As Timer)
         If Gr IsNot Nothing Then Gr.Dispose()
         Gr = Me.CreateGraphics
         Dim Rec As New Rectangle(Me.PanDays.Left, Me.PanDays.Top, Pan.Width, Pan.Height)
@@ -361,7 +361,7 @@ Partial Public Class ShMonthCalendar
         If MoveStat = MoveState.RD Then
             X1 = Me.PanDays.Left
             X2 = Pan.Width + PanDays.Left
-            RirhtTimer.Enabled = True
+            RightTimer.Enabled = True
         ElseIf MoveStat = MoveState.LD Then
             X1 = PanDays.Left
             X2 = PanDays.Left - Pan.Width
