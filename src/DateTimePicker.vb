@@ -159,11 +159,7 @@ Public Class DateTimePicker
     Public Property Format() As ShDateFormat
 
         Get
-            If DateFormat = ShDateFormat.LongDate Then
-                Return ShDateFormat.LongDate
-            Else
-                Return DateFormat
-            End If
+            Return DateFormat
         End Get
 
         Set(ByVal value As ShDateFormat)

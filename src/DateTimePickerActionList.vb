@@ -9,7 +9,6 @@ Public Class DateTimePickerActionList
     Private dteFormat As DateTimePicker.ShDateFormat
     Public Sub New(ByVal component As IComponent)
         MyBase.New(component)
-        myDateControl = component
         ' Throws InvalidCastException if the component is not this DateTimePicker.
         myDateControl = CType(component, DateTimePicker)
         designerActionSvc = GetService(GetType(DesignerActionUIService))

@@ -9,7 +9,6 @@ Public Class MonthCalendarActionList
     Private designerActionSvc As DesignerActionUIService = Nothing
     Public Sub New(ByVal component As IComponent)
         MyBase.New(component)
-        myDateControl = component
         ' Throws InvalidCastException if the component is not an ShMonthCalendar.
         myDateControl = CType(component, ShMonthCalendar)
         designerActionSvc = GetService(GetType(DesignerActionUIService))
